@@ -69,8 +69,8 @@ Public Class ConfigOptions
                         If tbl.TableName = "Εκδηλώσεις" Then
                             'set it to friday or saturday the 
                             'weekend before the events day
-                            If Weekday(CDate(tDate1), FirstDayOfWeek.Sunday) = 1 Then tDate1 = DateAdd("d", -2, tDate1)
-                            If Weekday(CDate(tDate1), FirstDayOfWeek.Sunday) = 7 Then tDate1 = DateAdd("d", -1, tDate1)
+                            If Weekday(CDate(tDate1), FirstDayOfWeek.Sunday) = 1 Then tDate1 = Format(DateAdd("d", -2, tDate1), "dd/MM/yyyy")
+                            If Weekday(CDate(tDate1), FirstDayOfWeek.Sunday) = 7 Then tDate1 = Format(DateAdd("d", -1, tDate1), "dd/MM/yyyy")
                         End If
                         'concatenate the dates
                         tDates += tDate1 & ","
@@ -181,6 +181,63 @@ Public Class ConfigOptions
         dPascha = DateAdd("d", 13, dEcDate)
         ' Begin our search on the ecMoon day.
         Return DateAdd("d", 8 - Weekday(dPascha, FirstDayOfWeek.Sunday), dPascha)
+    End Function
+
+    ''' <summary>
+    ''' The kind of one day as the year plan shows it, with its colour: "ok" (green) is a teaching
+    ''' day, cyan a working day without teaching, red a holiday, gray a weekend. A day before
+    ''' 1 September or after 30 June outside the teaching year has no kind and no colour ("").
+    ''' </summary>
+    Public Function DayKind(ByVal tmpDt As Date, ByRef sColor As String) As String
+        ' The lists hold their dates as "dd/MM/yyyy", so a day is looked up in that form.
+        Dim sDt As String = Format(tmpDt, "dd/MM/yyyy")
+        sColor = "red"
+        With tmpDt
+            If Weekday(tmpDt) = vbSunday Or Weekday(tmpDt) = vbSaturday Then
+                sColor = "gray"
+                Return "ΣΚ"
+                'Προετοιμασία
+            ElseIf .CompareTo(d_StartYearLes) < 0 Then
+                sColor = "cyan"
+                If tmpDt >= DateSerial(i_Year1, 9, 1) Then Return "Προετοιμασία"
+                sColor = ""
+                Return ""
+                'Κλείσιμο σχολ. έτους
+            ElseIf .CompareTo(d_EndYearLes) > 0 Then
+                sColor = "cyan"
+                If tmpDt <= DateSerial(i_year2, 6, 30) Then Return "Κλείσιμο έτους"
+                sColor = ""
+                Return ""
+                'Διακοπές Χριστουγέννων
+            ElseIf .CompareTo(DateSerial(i_Year1, 12, 24)) >= 0 AndAlso .CompareTo(DateSerial(i_year2, 1, 7)) <= 0 Then
+                Return "Διακοπές Χριστουγέννων"
+                'Διακοπές Πάσχα
+            ElseIf .CompareTo(DateAdd("d", -7, d_Pasxa)) >= 0 AndAlso .CompareTo(DateAdd("d", 7, d_Pasxa)) <= 0 Then
+                Return "Διακοπές Πάσχα"
+            ' Easter Sunday minus 48 days (6 weeks plus 6 days) is always a Monday. Plus
+            ' 50 days below (7 weeks plus 1) is also a Monday.
+            ElseIf .CompareTo(DateAdd("d", -48, d_Pasxa)) = 0 Then
+                Return "Καθ.Δευτέρα"
+            ElseIf .CompareTo(DateAdd("d", 50, d_Pasxa)) = 0 Then
+                Return "Αγ.Πνεύματος"
+            ElseIf .CompareTo(DateSerial(i_year2, 5, 1)) = 0 Then
+                Return "Πρωτομαγιά"
+            ElseIf .CompareTo(DateSerial(i_Year1, 10, 28)) = 0 Then
+                Return "Εθν.Εορτή"
+            ElseIf .CompareTo(DateSerial(i_year2, 3, 25)) = 0 Then
+                Return "Εθν.Εορτή"
+            ElseIf InStr(s_Argies, sDt) = 0 And InStr(s_Diafora, sDt) = 0 Then
+                'Αν Εκδήλωση ή Εκδρομή
+                If InStr(s_Events, sDt) = 0 And InStr(s_Ekdrom, sDt) = 0 Then
+                    sColor = "green"
+                    Return "ok"
+                End If
+                sColor = "cyan"
+                If InStr(s_Ekdrom, sDt) = 0 Then Return "Εκδήλωση"
+                Return "Εκδρομή"
+            End If
+        End With
+        Return "Αργία"
     End Function
 
     Public Property Argies() As String

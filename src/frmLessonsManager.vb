@@ -195,6 +195,7 @@ Public Class frmLessonsManager
 
 
     Private Sub FoldersToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuViewFolders.Click
+        ToggleFoldersVisible()
     End Sub
 
 #End Region
@@ -383,7 +384,12 @@ Public Class frmLessonsManager
             Dim strReturnValue As String
             strReturnValue = frmMySaveFileDialog.FileName
             If strReturnValue.Length Then
-                txtEditLesson.SaveFile(strReturnValue, RichTextBoxStreamType.PlainText)
+                ' The editor saves its own text; from the tree the selected lesson is written.
+                If txtEditLesson.Visible Then
+                    txtEditLesson.SaveFile(strReturnValue, RichTextBoxStreamType.PlainText)
+                Else
+                    System.IO.File.WriteAllText(strReturnValue, LessonText(TreeView.SelectedNode.Text))
+                End If
             End If
         Catch ex As ApplicationException
             MessageBox.Show("Παρουσιάστηκε πρόβλημα με το αρχείο: " & sLessonName & vbCrLf & ex.ToString, "Αδυναμία εξαγωγής", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -481,23 +487,27 @@ Public Class frmLessonsManager
         ' to initialize and set form's visibility.
 
 
-        Dim dr As DataRow
-        Dim StrImport As String = ""
         txtEditLesson.Clear()
         If TreeView.SelectedNode.Level > 0 Then
             sLesNameNoExt = TreeView.SelectedNode.Text
-            For Each dr In m_LesSet.Tables(TreeView.SelectedNode.Text).Rows
-                ' Rebuilds the same "name#hours" text that btnImportFile_Click parses, so an
-                ' edited lesson can be imported back unchanged.
-                StrImport &= dr(0).ToString & "#"
-                StrImport &= dr(1).ToString & vbCrLf
-            Next
-            txtEditLesson.Text = StrImport
+            txtEditLesson.Text = LessonText(sLesNameNoExt)
         End If
         txtNameOfLesson.Text = TreeView.SelectedNode.Text
         LoadEditRichTextBox()
 
     End Sub
+
+    Private Function LessonText(ByVal sLesson As String) As String
+        Dim dr As DataRow
+        Dim StrImport As String = ""
+        For Each dr In m_LesSet.Tables(sLesson).Rows
+            ' Rebuilds the same "name#hours" text that btnImportFile_Click parses, so an
+            ' edited lesson can be imported back unchanged.
+            StrImport &= dr(0).ToString & "#"
+            StrImport &= dr(1).ToString & vbCrLf
+        Next
+        Return StrImport
+    End Function
 
     Private Sub mnuEditCut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuEditCut.Click, mnuContextCut.Click
 

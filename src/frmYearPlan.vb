@@ -5,13 +5,6 @@ Public Class frmYearPlan
     ''' </summary>
     Private inYear1 As Int16 = frmMain.ConfigGen.Year1
     Private inYear2 As Int16 = frmMain.ConfigGen.Year2
-    Private inPasxa As DateTime = frmMain.ConfigGen.Pasxa           'Ημερομηνία Πάσχα
-    Private inFirstDate As DateTime = frmMain.ConfigGen.StartYearLes
-    Private inLastDate As DateTime = frmMain.ConfigGen.EndYearLes
-    Private inArgies As String = frmMain.ConfigGen.Argies       'Αργίες
-    Private inDiafora As String = frmMain.ConfigGen.Diafora     'Τ.Διαφοροποίησης
-    Private inEkdrom As String = frmMain.ConfigGen.Ekdrom       'Εκδρομές
-    Private inEvents As String = frmMain.ConfigGen.Events       'Εκδηλώσεις
     Private m_dates As New DataTable
 
     Private Sub Dates_Calc()
@@ -20,6 +13,8 @@ Public Class frmYearPlan
         Dim daysYear As Int16
         Dim i, d As Int16
         Dim tmpDt As DateTime
+        Dim sKind As String
+        Dim sColor As String = ""
         cntdaysYear = 0
         d = 0
         ' Clearing keeps a repeat call from doubling the rows that FillGrid looks up.
@@ -31,52 +26,14 @@ Public Class frmYearPlan
         daysYear = DateDiff("d", CDate("1/9/" & inYear1), CDate("30/6/" & inYear2))
         For i = 0 To daysYear
             tmpDt = DateAdd("d", i, DateTime.Parse("1/9/" & inYear1))
-            ' Weekday counts from Sunday = 1 to Saturday = 7, so only Monday to Friday get this
-            ' far; weekend days drop to the "ΣΚ" row below.
-            If Weekday(tmpDt) > vbSunday And Weekday(tmpDt) < vbSaturday Then
-                With tmpDt
-                    'Προετοιμασία
-                    If .CompareTo(inFirstDate) < 0 Then
-                        If tmpDt >= DateSerial(inYear1, 9, 1) Then Call Add2DB(tmpDt, "Προετοιμασία", "cyan") : d += 1
-                        'Κλείσιμο σχολ. έτους
-                    ElseIf .CompareTo(inLastDate) > 0 Then
-                        If tmpDt <= DateSerial(inYear2, 6, 30) Then Call Add2DB(tmpDt, "Κλείσιμο έτους", "cyan") : d += 1
-                        'Διακοπές Χριστουγέννων
-                    ElseIf .CompareTo(DateSerial(inYear1, 12, 24)) >= 0 AndAlso .CompareTo(DateSerial(inYear2, 1, 7)) <= 0 Then
-                        Call Add2DB(tmpDt, "Διακοπές Χριστουγέννων", "red")
-                        'Διακοπές Πάσχα
-                    ElseIf .CompareTo(DateAdd("d", -7, inPasxa)) >= 0 AndAlso .CompareTo(DateAdd("d", 7, inPasxa)) <= 0 Then
-                        Call Add2DB(tmpDt, "Διακοπές Πάσχα", "red")
-                    ' Easter Sunday minus 48 days (6 weeks plus 6 days) is always a Monday. Plus
-                    ' 50 days below (7 weeks plus 1) is also a Monday.
-                    ElseIf .CompareTo(DateAdd("d", -48, inPasxa)) = 0 Then
-                        Call Add2DB(tmpDt, "Καθ.Δευτέρα", "red")
-                    ElseIf .CompareTo(DateAdd("d", 50, inPasxa)) = 0 Then
-                        Call Add2DB(tmpDt, "Αγ.Πνεύματος", "red")
-                    ElseIf .CompareTo(DateSerial(inYear2, 5, 1)) = 0 Then
-                        Call Add2DB(tmpDt, "Πρωτομαγιά", "red")
-                    ElseIf .CompareTo(DateSerial(inYear1, 10, 28)) = 0 Then
-                        Call Add2DB(tmpDt, "Εθν.Εορτή", "red")
-                    ElseIf .CompareTo(DateSerial(inYear2, 3, 25)) = 0 Then
-                        Call Add2DB(tmpDt, "Εθν.Εορτή", "red")
-                    ElseIf InStr(inArgies, tmpDt) = 0 And InStr(inDiafora, tmpDt) = 0 Then
-                        d += 1
-                        'Αν Εκδήλωση ή Εκδρομή
-                        If InStr(inEvents, tmpDt) = 0 And InStr(inEkdrom, tmpDt) = 0 Then
-                            cntdaysYear += 1
-                            Call Add2DB(tmpDt, "ok", "green")
-                            icounter += 1
-                        ElseIf InStr(inEkdrom, tmpDt) = 0 Then
-                            Call Add2DB(tmpDt, "Εκδήλωση", "cyan")
-                        Else
-                            Call Add2DB(tmpDt, "Εκδρομή", "cyan")
-                        End If
-                    Else
-                        Call Add2DB(tmpDt, "Αργία", "red")
-                    End If
-                End With
-            Else
-                Call Add2DB(tmpDt, "ΣΚ", "gray")
+            ' ConfigOptions.DayKind gives each day its kind and colour; green and cyan days are
+            ' working days.
+            sKind = frmMain.ConfigGen.DayKind(tmpDt, sColor)
+            If sKind <> "" Then Call Add2DB(tmpDt, sKind, sColor)
+            If sColor = "green" Or sColor = "cyan" Then d += 1
+            If sKind = "ok" Then
+                cntdaysYear += 1
+                icounter += 1
             End If
         Next
     End Sub
