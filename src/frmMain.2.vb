@@ -373,7 +373,7 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub mnuRTextPaste_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuRTextPaste.Click, toolsTextPaste.Click
-        txtResults.Paste()
+        txtResults.Paste(DataFormats.GetFormat(DataFormats.UnicodeText))
     End Sub
 
     Private Sub mnuRTextDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuRTextDel.Click

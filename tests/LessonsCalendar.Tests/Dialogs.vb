@@ -11,8 +11,10 @@ Public Module Dialogs
     Public Function Answering(ByVal action As Action, ByVal ParamArray answers() As Action(Of Form)) As List(Of String)
         Dim seen As New List(Of String)
         Dim queue As New Queue(Of Action(Of Form))(answers)
-        Dim handled As New HashSet(Of Form)
+        ' Dialogs already open belong to an outer call.
+        Dim handled As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form))
         Dim busy As Boolean = False
+        Dim failure As Exception = Nothing
         Dim tmr As New Timer With {.Interval = 300}
         AddHandler tmr.Tick,
             Sub()
@@ -22,7 +24,12 @@ Public Module Dialogs
                         handled.Add(frm)
                         seen.Add(DialogText(frm))
                         busy = True
-                        If queue.Count > 0 Then queue.Dequeue()(frm) Else frm.DialogResult = DialogResult.Cancel
+                        Try
+                            If queue.Count > 0 Then queue.Dequeue()(frm) Else frm.DialogResult = DialogResult.Cancel
+                        Catch ex As Exception
+                            failure = ex
+                            frm.DialogResult = DialogResult.Cancel
+                        End Try
                         busy = False
                         Exit For
                     End If
@@ -35,6 +42,7 @@ Public Module Dialogs
             tmr.Stop()
             tmr.Dispose()
         End Try
+        If failure IsNot Nothing Then Throw New Exception("An answer failed", failure)
         Return seen
     End Function
 

@@ -1,0 +1,107 @@
+Imports System.IO
+Imports LessonsCalendar
+
+''' <summary>The Tools menu's windows, each opened from the main window, and the help and text commands.</summary>
+Public Class ToolsTests
+    Inherits ProgramTest
+
+    Private Shared Sub SelectLesson(ByVal les As frmLessonsManager, ByVal sLesson As String)
+        les.TreeView.SelectedNode = les.TreeView.Nodes(0).Nodes.Cast(Of TreeNode).First(Function(n) n.Text = sLesson)
+    End Sub
+
+    <Fact>
+    Public Sub LessonsManagerImportsDeletesExportsAndSaves()
+        Dim sExport As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & ".les")
+        Dim status As String = ""
+        Dim frm = MainForm()
+        Answering(Sub() frm.mnuToolsLesExpl.PerformClick(),
+                  Sub(dlg)
+                      Dim les = CType(dlg, frmLessonsManager)
+                      ' A new lesson, typed as "unit#hours" lines; a line with no '#' is one hour.
+                      les.mnuFileNew.PerformClick()
+                      les.txtNameOfLesson.Text = "Γεωμετρία"
+                      les.txtEditLesson.Text = "Τρίγωνα#2" & vbLf & "Κύκλος"
+                      les.btnImportFile.PerformClick()
+                      SelectLesson(les, "Γεωμετρία")
+                      status = les.stlblNumEnotites.Text & " " & les.stlblTotalHours.Text
+                      SelectLesson(les, "Μαθηματικά")
+                      Answering(Sub() les.btnExportToFile.PerformClick(), ChooseFile(sExport))
+                      SelectLesson(les, "Φυσική")
+                      Answering(Sub() les.mnuContextTreeViewDelete.PerformClick(), Reply(DialogResult.Yes))
+                      les.mnuFileSaveChanges.PerformClick()
+                      les.mnuFileClose.PerformClick()
+                  End Sub)
+        Assert.Equal("Ενότητες: 2 Ώρες: 3", status)
+        Assert.Equal("Ακέραιοι αριθμοί#2" & vbCrLf & "Κλάσματα#3" & vbCrLf & "Δεκαδικοί αριθμοί#2" & vbCrLf, File.ReadAllText(sExport))
+        ' The main window lists the lessons as saved, without a restart.
+        Assert.Equal({"Γεωμετρία", "Μαθηματικά"}, frm.cboLessons.Items.Cast(Of String).ToArray())
+        frm.cboLessons.SelectedItem = "Γεωμετρία"
+        Assert.Equal("Ενότητες: 2  Ώρες: 3", frm.lblTeachHours.Text)
+        File.Delete(sExport)
+    End Sub
+
+    <Fact>
+    Public Sub OptionsRefuseABadDateAndOkWritesWhatTheMainWindowReads()
+        Dim refused As List(Of String) = Nothing
+        Dim frm = MainForm()
+        Answering(Sub() frm.mnuToolsOptions.PerformClick(),
+                  Sub(dlg)
+                      Dim opt = CType(dlg, frmOptions)
+                      opt.txtSchYear.Text = "2025-26"
+                      opt.TabControl1.SelectedTab = opt.TabPage2
+                      opt.cboFiles.SelectedItem = "Αργίες"
+                      opt.txtDescription.Text = "Πολιούχος"
+                      opt.txtDate.Text = "32/05"
+                      refused = Answering(Sub() opt.Add_Button.PerformClick(), Reply(DialogResult.OK))
+                      opt.txtDate.Text = "05/05"
+                      opt.Add_Button.PerformClick()
+                      opt.OK_Button.PerformClick()
+                  End Sub)
+        Assert.StartsWith("Η ημερ/νία που δώσατε δεν ήταν σωστή.", refused.Single())
+        Assert.Equal("Σχολ. Έτος: 2025-26", frm.ToolLabelSchoolYear.Text)
+        Assert.Equal(#9/11/2025#, frm.txtDayFirst.Value.Date)
+        Assert.Equal("06/12/2025,30/01/2026,05/05/2026,", New ConfigOptions().Argies)
+    End Sub
+
+    <Fact>
+    Public Sub YearPlanColoursHolidayAndMovedEvent()
+        Dim frm = MainForm()
+        frm.mnuToolsYearPlan.PerformClick()
+        Dim plan = Application.OpenForms.OfType(Of frmYearPlan).Single()
+        ' Column 5 is January 2025, column 3 November 2024.
+        Dim dayCell = Function(col As Integer, day As Integer) plan.dgView.Rows.Cast(Of DataGridViewRow).
+            Select(Function(r) r.Cells(col)).First(Function(c) c.Value IsNot Nothing AndAlso CInt(c.Value) = day)
+        Assert.Equal({"Αργία", "Red"}, {dayCell(5, 30).ToolTipText, dayCell(5, 30).Style.BackColor.Name})
+        Assert.Equal({"Εκδήλωση", "Cyan"}, {dayCell(5, 31).ToolTipText, dayCell(5, 31).Style.BackColor.Name})
+        Assert.Equal({"Εκδήλωση", "Cyan"}, {dayCell(3, 15).ToolTipText, dayCell(3, 15).Style.BackColor.Name})
+        Assert.Equal({"ok", "Green"}, {dayCell(5, 29).ToolTipText, dayCell(5, 29).Style.BackColor.Name})
+    End Sub
+
+    <Fact>
+    Public Sub ResultsTextCutPasteAndDelete()
+        Dim frm = MainForm()
+        frm.txtResults.Text = "Δευ 16/09/2024  Κλάσματα"
+        frm.txtResults.Select(16, 8)
+        frm.mnuRTextCut.PerformClick()
+        Assert.Equal("Δευ 16/09/2024  ", frm.txtResults.Text)
+        frm.txtResults.Select(0, 4)
+        frm.mnuRTextDel.PerformClick()
+        Assert.Equal("16/09/2024  ", frm.txtResults.Text)
+        frm.txtResults.Select(frm.txtResults.TextLength, 0)
+        frm.toolsTextPaste.PerformClick()
+        Assert.Equal("16/09/2024  Κλάσματα", frm.txtResults.Text)
+    End Sub
+
+    <Fact>
+    Public Sub StatusBarTellsTheHighlightedMenuItem()
+        Dim frm = MainForm()
+        frm.mnuFiles.ShowDropDown()
+        frm.mnuFilesNew.Select()
+        frm.mnuFiles.DropDown.Refresh()
+        Assert.Equal("Νέο βιβλίο", frm.statBarHelp.Text)
+        frm.mnuFileExit.Select()
+        frm.mnuFiles.DropDown.Refresh()
+        Assert.Equal("Έξοδος από το Πρόγραμμα", frm.statBarHelp.Text)
+        frm.mnuFiles.HideDropDown()
+    End Sub
+End Class
