@@ -286,6 +286,8 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub mnuFilesPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuFilesPrint.Click, toolsTextPrint.Click
+        ' Under Mono a preview leaves its own controller on the document; printing goes to the printer.
+        PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController
         If PrintDialog1.ShowDialog(Me) = DialogResult.OK Then PrintDocument1.Print()
     End Sub
 

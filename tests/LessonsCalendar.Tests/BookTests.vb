@@ -57,7 +57,9 @@ Public Class BookTests
         Dim frm = MainForm()
         Dim sLines = Enumerable.Range(1, 120).Select(Function(i) "Γραμμή " & i.ToString("000")).ToArray()
         frm.txtResults.Lines = sLines
-        Answering(Sub() frm.mnuFilesPrint.PerformClick(), Reply(DialogResult.OK))
+        ' A preview first, as a user would; the print still goes to the printer.
+        Assert.Single(Answering(Sub() frm.mnuFilesPrintPreview.PerformClick()))
+        Answering(Sub() frm.mnuFilesPrint.PerformClick(), Press("OK"))
 
         Dim sPdf As String = Nothing
         For i As Integer = 1 To 120

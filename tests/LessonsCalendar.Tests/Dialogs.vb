@@ -50,6 +50,15 @@ Public Module Dialogs
         Return Sub(frm) frm.DialogResult = result
     End Function
 
+    ''' <summary>Presses the dialog's button of that text, as a user does.</summary>
+    Public Function Press(ByVal sButton As String) As Action(Of Form)
+        Return Sub(frm) AllControls(frm).OfType(Of Button).First(Function(btn) btn.Text = sButton).PerformClick()
+    End Function
+
+    Private Function AllControls(ByVal ctl As Control) As IEnumerable(Of Control)
+        Return ctl.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(AllControls(c)))
+    End Function
+
     ''' <summary>A message box's own text, else the window's title.</summary>
     Private Function DialogText(ByVal frm As Form) As String
         Dim fld = frm.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
