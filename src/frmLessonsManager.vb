@@ -223,7 +223,9 @@ Public Class frmLessonsManager
         ' A nonzero length means a file name was picked.
         If strReturnValue.Length Then
 
-            txtEditLesson.LoadFile(strReturnValue, RichTextBoxStreamType.PlainText)
+            ' Read as RichTextBox.LoadFile reads plain text on Windows (the system's encoding);
+            ' Mono's LoadFile loses every letter outside ASCII.
+            txtEditLesson.Text = System.IO.File.ReadAllText(strReturnValue, System.Text.Encoding.Default)
 
             ' set names - load control with data
             sLessonName = GetFileName(strReturnValue)
@@ -384,11 +386,12 @@ Public Class frmLessonsManager
             Dim strReturnValue As String
             strReturnValue = frmMySaveFileDialog.FileName
             If strReturnValue.Length Then
-                ' The editor saves its own text; from the tree the selected lesson is written.
+                ' The editor saves its own text; from the tree the selected lesson is written, in
+                ' the encoding that import reads.
                 If txtEditLesson.Visible Then
-                    txtEditLesson.SaveFile(strReturnValue, RichTextBoxStreamType.PlainText)
+                    System.IO.File.WriteAllText(strReturnValue, txtEditLesson.Text, System.Text.Encoding.Default)
                 Else
-                    System.IO.File.WriteAllText(strReturnValue, LessonText(TreeView.SelectedNode.Text))
+                    System.IO.File.WriteAllText(strReturnValue, LessonText(TreeView.SelectedNode.Text), System.Text.Encoding.Default)
                 End If
             End If
         Catch ex As ApplicationException

@@ -12,15 +12,15 @@ Public Class ToolsTests
     <Fact>
     Public Sub LessonsManagerImportsDeletesExportsAndSaves()
         Dim sExport As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & ".les")
+        Dim sImport As String = Path.Combine(Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString())).FullName, "Γεωμετρία.les")
+        File.WriteAllText(sImport, "Τρίγωνα#2" & vbLf & "Κύκλος" & vbLf)
         Dim status As String = ""
         Dim frm = MainForm()
         Answering(Sub() frm.mnuToolsLesExpl.PerformClick(),
                   Sub(dlg)
                       Dim les = CType(dlg, frmLessonsManager)
-                      ' A new lesson, typed as "unit#hours" lines; a line with no '#' is one hour.
-                      les.mnuFileNew.PerformClick()
-                      les.txtNameOfLesson.Text = "Γεωμετρία"
-                      les.txtEditLesson.Text = "Τρίγωνα#2" & vbLf & "Κύκλος"
+                      ' A lesson file of "unit#hours" lines, named after the lesson; a line with no '#' is one hour.
+                      Answering(Sub() les.mnuFileImportFromFile.PerformClick(), ChooseFile(sImport))
                       les.btnImportFile.PerformClick()
                       SelectLesson(les, "Γεωμετρία")
                       status = les.stlblNumEnotites.Text & " " & les.stlblTotalHours.Text
@@ -38,6 +38,7 @@ Public Class ToolsTests
         frm.cboLessons.SelectedItem = "Γεωμετρία"
         Assert.Equal("Ενότητες: 2  Ώρες: 3", frm.lblTeachHours.Text)
         File.Delete(sExport)
+        Directory.Delete(Path.GetDirectoryName(sImport), True)
     End Sub
 
     <Fact>
