@@ -62,6 +62,10 @@ Public Class frmLessonsManager
         TreeView.Nodes.Clear()
         LoadTree()
 
+        ' Mono sizes the top panel for one row, while it holds the menu and the two tool strips
+        ' one under the other.
+        ToolStripContainer.TopToolStripPanel.MinimumSize = New Size(0, tbImportToolStrip.Bottom)
+
         ' set non-visible objects
         txtEditLesson.Visible = False
         ' The import strip and Save stay hidden or disabled until an edit starts or a change is
