@@ -535,7 +535,8 @@ Public Class frmLessonsManager
 
         ' Default richtext control method 
         ' paste from clipboard.
-        txtEditLesson.Paste()
+        ' As plain text: Mono's rich-text paste garbles Greek letters.
+        txtEditLesson.Paste(DataFormats.GetFormat(DataFormats.UnicodeText))
 
 
     End Sub

@@ -375,6 +375,7 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub mnuRTextPaste_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuRTextPaste.Click, toolsTextPaste.Click
+        ' As plain text: Mono's rich-text paste garbles Greek letters.
         txtResults.Paste(DataFormats.GetFormat(DataFormats.UnicodeText))
     End Sub
 
