@@ -209,9 +209,6 @@ Partial Public Class frmMain
         Dim index As Short
         oBook.FirstDate = txtDayFirst.Value.Date
         oBook.LastDate = txtDayLast.Value.Date
-        For index = 0 To m_DropDatesTable.Rows.Count - 1
-            oBook.ExceptionDates(index) = m_DropDatesTable.Rows(index)(0)
-        Next
         For index = 2 To 6
             If CType(grpDays.Controls("chkDay" & index), CheckBox).Checked Then sDays &= index
         Next
@@ -229,6 +226,7 @@ Partial Public Class frmMain
         tblDates = m_ΒοοκDataSet.Tables.Add("ExceptionDates")
         tblDates.Columns.Add("Date", GetType(Date))
         For index = 0 To m_DropDatesTable.Rows.Count - 1
+            oBook.ExceptionDates(index) = m_DropDatesTable.Rows(index)(0)
             tblDates.Rows.Add(oBook.ExceptionDates(index))
         Next
         m_ΒοοκDataSet.WriteXml(sFileName, XmlWriteMode.WriteSchema)
@@ -249,8 +247,10 @@ Partial Public Class frmMain
         trow = m_ConfigTable.Rows(0)
         oBook.FirstDate = trow("FirstDate")
         oBook.LastDate = trow("LastDate")
+        m_DropDatesTable.Clear()
         For index = 0 To m_ΒοοκDataSet.Tables("ExceptionDates").Rows.Count - 1
             oBook.ExceptionDates(index) = m_ΒοοκDataSet.Tables("ExceptionDates").Rows(index)(0)
+            m_DropDatesTable.Rows.Add(oBook.ExceptionDates(index))
         Next
 
         txtDayFirst.Value = oBook.FirstDate
@@ -260,10 +260,6 @@ Partial Public Class frmMain
             CType(grpDays.Controls("chkDay" & index), CheckBox).Checked = trow("Days").ToString.Contains(CStr(index))
         Next
         chkAllDays.Checked = trow("AllDays")
-        m_DropDatesTable.Clear()
-        For index = 0 To m_ΒοοκDataSet.Tables("ExceptionDates").Rows.Count - 1
-            m_DropDatesTable.Rows.Add(oBook.ExceptionDates(index))
-        Next
         ' The list and the counts are worked out again; the text is the saved one, edits included.
         GetChoices()
         Calc_Dates()
