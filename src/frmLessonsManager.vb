@@ -254,6 +254,12 @@ Public Class frmLessonsManager
 
         tbStandard.Hide()
         tbImportToolStrip.Show()
+        ' Under Mono the name box's TextBox is left 0 px wide, so it can't be clicked, and the strip
+        ' is sized without it, with Εισαγωγή and Ακύρωση in its overflow. The TextBox is put on its
+        ' item before it is widened (widened first, X leaves it where it was), then the strip is sized.
+        txtNameOfLesson.Control.Left = txtNameOfLesson.Bounds.Left
+        txtNameOfLesson.Width = txtNameOfLesson.Width
+        tbImportToolStrip.Width = tbImportToolStrip.PreferredSize.Width
         mnuEdit.Enabled = True
         ' Hides the tree so the editor fills the form. RestoreConfig shows it again.
         SplitContainer.Panel1Collapsed = True

@@ -15,6 +15,9 @@ Partial Public Class frmMain
         statBarDate.Text = Format(Today, "dd/MM/yyyy")
         ShowSchoolYear()
         LoadLessons()
+        ' My.Application turns the compatible text rendering off. Under Mono this label is then
+        ' measured too low for its text, which is not drawn.
+        lblTeachHours.UseCompatibleTextRendering = True
         ' The excluded dates of the book, one Date a row; the key lets a day be looked up.
         m_DropDatesTable.TableName = "ExceptionDates"
         m_DropDatesTable.Columns.Add("Date", GetType(Date))

@@ -28,6 +28,8 @@ Public Class MainWindowTests
         Assert.Equal({"Μαθηματικά", "Φυσική"}, frm.cboLessons.Items.Cast(Of String).ToArray())
         frm.cboLessons.SelectedItem = "Μαθηματικά"
         Assert.Equal("Ενότητες: 3  Ώρες: 7", frm.lblTeachHours.Text)
+        ' High enough for its text to be drawn.
+        Assert.True(frm.lblTeachHours.ClientSize.Height >= frm.lblTeachHours.Font.Height)
         frm.txtDayFirst.Value = #1/2/2025#
         frm.mnuDatesSchYear.PerformClick()
         Assert.Equal(#9/11/2024#, frm.txtDayFirst.Value.Date)

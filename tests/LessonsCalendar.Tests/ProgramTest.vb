@@ -11,6 +11,11 @@ Public MustInherit Class ProgramTest
 
     Protected ReadOnly ConfigDir As String = Path.Combine(Application.StartupPath, "ApplConfig")
 
+    ' As My.Application does before the first window.
+    Shared Sub New()
+        Application.SetCompatibleTextRenderingDefault(False)
+    End Sub
+
     Protected Sub New()
         Dim shipped As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "ApplConfig")
         Directory.CreateDirectory(ConfigDir)

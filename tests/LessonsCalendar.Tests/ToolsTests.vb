@@ -21,8 +21,15 @@ Public Class ToolsTests
                       Dim les = CType(dlg, frmLessonsManager)
                       ' A lesson file of "unit#hours" lines, named after the lesson; a line with no '#' is one hour.
                       Answering(Sub() les.mnuFileImportFromFile.PerformClick(), ChooseFile(sImport))
+                      ' The name box proposes the file's name, on its item where it can be clicked, and takes another.
+                      Dim box As Control = les.txtNameOfLesson.Control
+                      Assert.Equal("Γεωμετρία", box.Text)
+                      Assert.Equal(les.txtNameOfLesson.Bounds.Left, box.Left)
+                      Assert.True(box.Width > 0)
+                      Assert.False(les.btnImportFile.IsOnOverflow)
+                      box.Text = "Γεωμετρία Α"
                       les.btnImportFile.PerformClick()
-                      SelectLesson(les, "Γεωμετρία")
+                      SelectLesson(les, "Γεωμετρία Α")
                       status = les.stlblNumEnotites.Text & " " & les.stlblTotalHours.Text
                       SelectLesson(les, "Μαθηματικά")
                       Answering(Sub() les.btnExportToFile.PerformClick(), ChooseFile(sExport))
@@ -34,8 +41,8 @@ Public Class ToolsTests
         Assert.Equal("Ενότητες: 2 Ώρες: 3", status)
         Assert.Equal("Ακέραιοι αριθμοί#2" & vbCrLf & "Κλάσματα#3" & vbCrLf & "Δεκαδικοί αριθμοί#2" & vbCrLf, File.ReadAllText(sExport))
         ' The main window lists the lessons as saved, without a restart.
-        Assert.Equal({"Γεωμετρία", "Μαθηματικά"}, frm.cboLessons.Items.Cast(Of String).ToArray())
-        frm.cboLessons.SelectedItem = "Γεωμετρία"
+        Assert.Equal({"Γεωμετρία Α", "Μαθηματικά"}, frm.cboLessons.Items.Cast(Of String).ToArray())
+        frm.cboLessons.SelectedItem = "Γεωμετρία Α"
         Assert.Equal("Ενότητες: 2  Ώρες: 3", frm.lblTeachHours.Text)
         File.Delete(sExport)
         Directory.Delete(Path.GetDirectoryName(sImport), True)
