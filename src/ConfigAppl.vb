@@ -54,7 +54,7 @@ Public Class ConfigOptions
                         tLine = tbl.Rows(j).Item(0).ToString
                         ' Characters 3 and 4 are the month, which is made zero-based here.
                         ' September to December take the first year and January to June the
-                        ' second. July and August are rejected.
+                        ' second. July and August are rejected and left out of the list.
                         Select Case CShort(tLine.Substring(3, 2)) - 1
                             Case 8 To 11
                                 tDate1 = tLine & "/" & i_Year1
@@ -62,6 +62,7 @@ Public Class ConfigOptions
                                 tDate1 = tLine & "/" & i_year2
                             Case Else
                                 MsgBox("Υπάρχει κάποιο λάθος στις ημερομηνίες του αρχείου : " & tbl.TableName, MsgBoxStyle.Exclamation, "ConfigAppl.Open")
+                                Continue For
                         End Select
                         ' A Sunday moves back two days and a Saturday one day, so events
                         ' always land on Friday. The Saturday check runs after the Sunday one,

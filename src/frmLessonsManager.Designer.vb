@@ -364,7 +364,7 @@ Partial Class frmLessonsManager
         'mnuFileClose
         '
         Me.mnuFileClose.Name = "mnuFileClose"
-        Me.mnuFileClose.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.X), System.Windows.Forms.Keys)
+        Me.mnuFileClose.ShortcutKeys = CType((System.Windows.Forms.Keys.Alt Or System.Windows.Forms.Keys.F4), System.Windows.Forms.Keys)
         Me.mnuFileClose.Size = New System.Drawing.Size(249, 22)
         Me.mnuFileClose.Text = "&Κλείσιμο"
         '

@@ -32,7 +32,13 @@ Public Class frmLessonsManager
                 e.Cancel = True
                 Exit Sub
             ElseIf res = DialogResult.Yes Then
-                m_LesSet.WriteXml(Application.StartupPath & "\ApplConfig\Lessons.xml", XmlWriteMode.WriteSchema)
+                ' Saved as Save does. If the file can't be written, its message shows and the form
+                ' stays open with the changes.
+                mnuFileSaveChanges_Click(Nothing, Nothing)
+                If bLesSetChange Or m_LesSet.HasChanges Then
+                    e.Cancel = True
+                    Exit Sub
+                End If
                 m_LesSet.Dispose()
             End If
         Else
@@ -129,8 +135,8 @@ Public Class frmLessonsManager
         ' with treeview selected node (table).
 
         Dim dr As DataRow
-        ' The totals are Short, so adding hours past 32767 overflows. Any hours text that CInt
-        ' cannot convert throws inside the loop.
+        ' The totals are Short, so adding hours past 32767 overflows. Hours text that is not a
+        ' number counts as 0.
         Dim NumOfEnot As Short = 0
         Dim NumOfHour As Short = 0
         ListView.Items.Clear()
@@ -143,7 +149,7 @@ Public Class frmLessonsManager
                 lst = ListView.Items.Add(dr(0))
                 NumOfEnot += 1
                 lst.SubItems.Add(dr(1))
-                NumOfHour += CInt(dr(1))
+                NumOfHour += Val(dr(1))
             Next
         End If
         lblStatus.Text = "Διαχείριση μαθημάτων"
@@ -263,7 +269,7 @@ Public Class frmLessonsManager
         mnuEdit.Enabled = True
         ' Hides the tree so the editor fills the form. RestoreConfig shows it again.
         SplitContainer.Panel1Collapsed = True
-        Me.Text = Me.Text & " ( " & sLessonName & " )"
+        Me.Text = cFormName & " ( " & sLessonName & " )"
         txtEditLesson.Dock = DockStyle.Fill
         txtEditLesson.Visible = True
         lblStatus.Text = "Κειμενογράφος μαθήματος"
@@ -307,6 +313,11 @@ Public Class frmLessonsManager
         Dim result As DialogResult
         Try
 
+            ' The name is the table's name, and a table can't be looked up by an empty name.
+            If sLesNameNoExt = "" Then
+                MessageBox.Show("Πληκτρολογήστε το όνομα του μαθήματος.", "Αδυναμία εισαγωγής", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
+            End If
             If m_LesSet.Tables.Contains(sLesNameNoExt) Then
                 result = MessageBox.Show("Το μάθημα '" & sLesNameNoExt & "' υπάρχει ήδη." & "Θέλετε να αντικατασταθεί;", "Επιβεβαίωση εισαγωγής", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Exclamation)
                 ' Cancel keeps the editor open with its text. No leaves the existing lesson as it
@@ -324,7 +335,7 @@ Public Class frmLessonsManager
 
             m_LesSet.Tables.Add(sLesNameNoExt)
             ' Columns added by name only are String columns, so hours are kept as text and
-            ' converted with CInt only when totals are shown.
+            ' converted with Val only when totals are shown.
             m_LesSet.Tables(sLesNameNoExt).Columns.Add("Ενότητα")
             m_LesSet.Tables(sLesNameNoExt).Columns.Add("Ώρες")
 
@@ -347,7 +358,7 @@ Public Class frmLessonsManager
                     Else
                         LoadLesson(0) = str.Substring(0, iPos).Trim
                         ' Everything after the first '#' becomes the hours text. So "A#2#x" gives
-                        ' hours "2#x", and CInt in LoadListView cannot convert that.
+                        ' hours "2#x", which the totals count as 2.
                         LoadLesson(1) = str.Substring(iPos + 1, str.Length - (iPos + 1)).Trim
                     End If
                     m_LesSet.Tables(sLesNameNoExt).Rows.Add(LoadLesson)
@@ -404,7 +415,7 @@ Public Class frmLessonsManager
                     System.IO.File.WriteAllText(strReturnValue, LessonText(TreeView.SelectedNode.Text), System.Text.Encoding.Default)
                 End If
             End If
-        Catch ex As ApplicationException
+        Catch ex As Exception
             MessageBox.Show("Παρουσιάστηκε πρόβλημα με το αρχείο: " & sLessonName & vbCrLf & ex.ToString, "Αδυναμία εξαγωγής", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
@@ -445,7 +456,7 @@ Public Class frmLessonsManager
                 mnuFileSaveChanges.Enabled = False
             End If
 
-        Catch ex As ApplicationException
+        Catch ex As Exception
             MessageBox.Show("Παρουσιάστηκε πρόβλημα με το αρχείο: \ApplConfig\Lessons.xml" & vbCrLf & ex.ToString, "Αδυναμία αποθήκευσης", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
@@ -459,6 +470,7 @@ Public Class frmLessonsManager
         ' for data entry.
 
         sLesNameNoExt = "Νέο μάθημα"
+        sLessonName = sLesNameNoExt
         ' Only the proposed name is set here. No table exists until the user imports the text.
         txtNameOfLesson.Text = sLesNameNoExt
         LoadEditRichTextBox()
@@ -503,6 +515,7 @@ Public Class frmLessonsManager
         txtEditLesson.Clear()
         If TreeView.SelectedNode.Level > 0 Then
             sLesNameNoExt = TreeView.SelectedNode.Text
+            sLessonName = sLesNameNoExt
             txtEditLesson.Text = LessonText(sLesNameNoExt)
         End If
         txtNameOfLesson.Text = TreeView.SelectedNode.Text

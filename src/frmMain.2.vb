@@ -64,7 +64,7 @@ Partial Public Class frmMain
         Dim index As Short
         If cboLessons.SelectedIndex < 0 Then Exit Sub
         For Each dr In m_DataSetLessons.Tables(cboLessons.Text).Rows
-            For index = 1 To CShort(dr("Ώρες"))
+            For index = 1 To Val(dr("Ώρες"))
                 lstEnotites.Add(dr("Ενότητα").ToString)
             Next
         Next

@@ -260,7 +260,7 @@ Public Class frmOptions
 
                 End If
             End If
-        Catch e1 As System.ApplicationException
+        Catch e1 As System.Exception
             MessageBox.Show("Παρουσιάστηκε πρόβλημα με την ημερ/νία: " & sender.Text & vbCrLf & e1.ToString, "Λάθος δεδομένα", MessageBoxButtons.OK, MessageBoxIcon.Error)
             e.Cancel = True
             sender.SelectAll()

@@ -166,6 +166,7 @@ Public Class frmYearPlan
 
         ' Get the region data for the region.
         myRegionData = myRegion.GetRegionData()
+        myRegion.Dispose()
 
         ' Get the length of the array for the RegionData object. 
         myArraySize = myRegionData.Data.Length
@@ -198,6 +199,8 @@ Public Class frmYearPlan
             e.Graphics.DrawString(dat.Data(x).ToString(), myFont, myBrush, New PointF(xStart, yStart))
             xStart += 30
         Next x
+        myFont.Dispose()
+        myBrush.Dispose()
     End Sub
 
     Private Sub picBox_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles picBox.Paint

@@ -6,7 +6,8 @@ Public Module Dialogs
 
     ''' <summary>
     ''' Runs the action; each modal dialog that opens meanwhile goes to the next answer in turn
-    ''' (with none left it is cancelled). Returns the text of each dialog seen.
+    ''' (with none left it is cancelled, or after a failed answer given No, so that a window asking
+    ''' to save its changes closes). Returns the text of each dialog seen.
     ''' </summary>
     Public Function Answering(ByVal action As Action, ByVal ParamArray answers() As Action(Of Form)) As List(Of String)
         Dim seen As New List(Of String)
@@ -25,10 +26,11 @@ Public Module Dialogs
                         seen.Add(DialogText(frm))
                         busy = True
                         Try
-                            If queue.Count > 0 Then queue.Dequeue()(frm) Else frm.DialogResult = DialogResult.Cancel
+                            If queue.Count > 0 Then queue.Dequeue()(frm) Else frm.DialogResult = If(failure Is Nothing, DialogResult.Cancel, DialogResult.No)
                         Catch ex As Exception
                             failure = ex
-                            frm.DialogResult = DialogResult.Cancel
+                            ' Later, as the window may ask something on closing, which this tick then can't answer.
+                            frm.BeginInvoke(Sub() frm.DialogResult = DialogResult.Cancel)
                         End Try
                         busy = False
                         Exit For

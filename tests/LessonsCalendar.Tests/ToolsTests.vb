@@ -49,23 +49,71 @@ Public Class ToolsTests
     End Sub
 
     <Fact>
+    Public Sub LessonsManagerEditorKeepsItsTextAndRefusesWhatItCannotStore()
+        Dim seen As New List(Of String)
+        Dim frm = MainForm()
+        Answering(Sub() frm.mnuToolsLesExpl.PerformClick(),
+                  Sub(dlg)
+                      Dim les = CType(dlg, frmLessonsManager)
+                      les.mnuFileNew.PerformClick()
+                      ' Ctrl+X in the editor, as a key press reaches the window's menus, cuts; it does not close the window.
+                      les.txtEditLesson.Text = "Μονάδα#x"
+                      les.txtEditLesson.SelectAll()
+                      Dim cmdKey = GetType(Control).GetMethod("ProcessCmdKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                      cmdKey.Invoke(les.txtEditLesson, {Message.Create(les.txtEditLesson.Handle, &H100, IntPtr.Zero, IntPtr.Zero), Keys.Control Or Keys.X})
+                      Assert.True(les.Visible)
+                      Assert.Equal("", les.txtEditLesson.Text)
+                      les.txtEditLesson.Text = "Μονάδα#x"
+                      ' An empty name is refused.
+                      les.txtNameOfLesson.Text = ""
+                      seen.AddRange(Answering(Sub() les.btnImportFile.PerformClick(), Reply(DialogResult.OK)))
+                      ' Hours that are not a number count as none.
+                      les.txtNameOfLesson.Text = "Ανάγνωση"
+                      les.btnImportFile.PerformClick()
+                      SelectLesson(les, "Ανάγνωση")
+                      Assert.Equal("Ώρες: 0", les.stlblTotalHours.Text)
+                      ' A file that can't be written: Save and closing say so, and the changes stay.
+                      Using locked As New FileStream(Path.Combine(ConfigDir, "Lessons.xml"), FileMode.Open, FileAccess.Read, FileShare.None)
+                          seen.AddRange(Answering(Sub() les.mnuFileSaveChanges.PerformClick(), Reply(DialogResult.OK)))
+                          seen.AddRange(Answering(Sub() les.mnuFileClose.PerformClick(), Reply(DialogResult.Yes), Reply(DialogResult.OK)))
+                      End Using
+                      Assert.True(les.Visible)
+                      les.mnuFileSaveChanges.PerformClick()
+                      les.mnuFileClose.PerformClick()
+                  End Sub)
+        Assert.Equal(4, seen.Count)
+        Assert.Equal("Πληκτρολογήστε το όνομα του μαθήματος.", seen(0))
+        Assert.StartsWith("Παρουσιάστηκε πρόβλημα με το αρχείο: \ApplConfig\Lessons.xml", seen(1))
+        Assert.StartsWith("Υπάρχουν αλλαγές που δεν έχουν αποθηκευτεί.", seen(2))
+        Assert.StartsWith("Παρουσιάστηκε πρόβλημα με το αρχείο: \ApplConfig\Lessons.xml", seen(3))
+        frm.cboLessons.SelectedItem = "Ανάγνωση"
+        Assert.Equal("Ενότητες: 1  Ώρες: 0", frm.lblTeachHours.Text)
+    End Sub
+
+    <Fact>
     Public Sub OptionsRefuseABadDateAndOkWritesWhatTheMainWindowReads()
-        Dim refused As List(Of String) = Nothing
+        Dim refused As New List(Of String)
         Dim frm = MainForm()
         Answering(Sub() frm.mnuToolsOptions.PerformClick(),
                   Sub(dlg)
                       Dim opt = CType(dlg, frmOptions)
                       opt.txtSchYear.Text = "2025-26"
+                      ' A start with no day is refused with a message.
+                      opt.txtStartSchYear.Text = "  /09"
+                      refused.AddRange(Answering(Sub() opt.ValidateChildren(), Reply(DialogResult.OK)))
+                      opt.txtStartSchYear.Text = "11/09"
                       opt.TabControl1.SelectedTab = opt.TabPage2
                       opt.cboFiles.SelectedItem = "Αργίες"
                       opt.txtDescription.Text = "Πολιούχος"
                       opt.txtDate.Text = "32/05"
-                      refused = Answering(Sub() opt.Add_Button.PerformClick(), Reply(DialogResult.OK))
+                      refused.AddRange(Answering(Sub() opt.Add_Button.PerformClick(), Reply(DialogResult.OK)))
                       opt.txtDate.Text = "05/05"
                       opt.Add_Button.PerformClick()
                       opt.OK_Button.PerformClick()
                   End Sub)
-        Assert.StartsWith("Η ημερ/νία που δώσατε δεν ήταν σωστή.", refused.Single())
+        Assert.Equal(2, refused.Count)
+        Assert.StartsWith("Παρουσιάστηκε πρόβλημα με την ημερ/νία:   /09", refused(0))
+        Assert.StartsWith("Η ημερ/νία που δώσατε δεν ήταν σωστή.", refused(1))
         Assert.Equal("Σχολ. Έτος: 2025-26", frm.ToolLabelSchoolYear.Text)
         Assert.Equal(#9/11/2025#, frm.txtDayFirst.Value.Date)
         Assert.Equal("06/12/2025,30/01/2026,05/05/2026,", New ConfigOptions().Argies)
