@@ -216,9 +216,9 @@ Partial Public Class frmMain
             If CType(grpDays.Controls("chkDay" & index), CheckBox).Checked Then sDays &= index
         Next
 
-        m_ΒοοκDataSet.Reset()
-        m_ΒοοκDataSet.DataSetName = "Book"
-        m_ConfigTable = m_ΒοοκDataSet.Tables.Add("Config")
+        m_BookDataSet.Reset()
+        m_BookDataSet.DataSetName = "Book"
+        m_ConfigTable = m_BookDataSet.Tables.Add("Config")
         m_ConfigTable.Columns.Add("FirstDate", GetType(Date))
         m_ConfigTable.Columns.Add("LastDate", GetType(Date))
         m_ConfigTable.Columns.Add("Lesson")
@@ -226,13 +226,13 @@ Partial Public Class frmMain
         m_ConfigTable.Columns.Add("AllDays", GetType(Boolean))
         m_ConfigTable.Columns.Add("Text")
         m_ConfigTable.Rows.Add(oBook.FirstDate, oBook.LastDate, cboLessons.Text, sDays, chkAllDays.Checked, txtResults.Text)
-        tblDates = m_ΒοοκDataSet.Tables.Add("ExceptionDates")
+        tblDates = m_BookDataSet.Tables.Add("ExceptionDates")
         tblDates.Columns.Add("Date", GetType(Date))
         For index = 0 To m_DropDatesTable.Rows.Count - 1
             oBook.ExceptionDates(index) = m_DropDatesTable.Rows(index)(0)
             tblDates.Rows.Add(oBook.ExceptionDates(index))
         Next
-        m_ΒοοκDataSet.WriteXml(sFileName, XmlWriteMode.WriteSchema)
+        m_BookDataSet.WriteXml(sFileName, XmlWriteMode.WriteSchema)
         bBookChange = False
     End Sub
 
@@ -244,15 +244,15 @@ Partial Public Class frmMain
         dlgOpenFile.Filter = "Βιβλίο (*.xml)|*.xml"
         If dlgOpenFile.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
 
-        m_ΒοοκDataSet.Reset()
-        m_ΒοοκDataSet.ReadXml(dlgOpenFile.FileName, XmlReadMode.ReadSchema)
-        m_ConfigTable = m_ΒοοκDataSet.Tables("Config")
+        m_BookDataSet.Reset()
+        m_BookDataSet.ReadXml(dlgOpenFile.FileName, XmlReadMode.ReadSchema)
+        m_ConfigTable = m_BookDataSet.Tables("Config")
         trow = m_ConfigTable.Rows(0)
         oBook.FirstDate = trow("FirstDate")
         oBook.LastDate = trow("LastDate")
         m_DropDatesTable.Clear()
-        For index = 0 To m_ΒοοκDataSet.Tables("ExceptionDates").Rows.Count - 1
-            oBook.ExceptionDates(index) = m_ΒοοκDataSet.Tables("ExceptionDates").Rows(index)(0)
+        For index = 0 To m_BookDataSet.Tables("ExceptionDates").Rows.Count - 1
+            oBook.ExceptionDates(index) = m_BookDataSet.Tables("ExceptionDates").Rows(index)(0)
             m_DropDatesTable.Rows.Add(oBook.ExceptionDates(index))
         Next
 

@@ -10,11 +10,7 @@ Partial Public Class frmMain
     ''' some code reassigns it.
     ''' </summary>
     Private m_DataSetLessons As New DataSet
-    ''' <summary>
-    ''' The name of this field is spelled with Greek letters, not Latin ones, so a reference typed
-    ''' with Latin letters refers to a different, undeclared name and does not compile.
-    ''' </summary>
-    Private m_ΒοοκDataSet As New DataSet
+    Private m_BookDataSet As New DataSet
     Private m_ConfigTable As New DataTable
     Private m_DropDatesTable As New DataTable
     Private m_dt_dates As New DataTable
