@@ -29,7 +29,7 @@ Public Class ConfigOptions
         Dim tLine As String = ""
         Dim tDate1 As String = ""
         Dim tDates As String = ""
-        Dim j, k As Short
+        Dim j As Short
 
         ' The GenConfig table must come before the date tables in the file, because their year
         ' suffixes come from i_Year1 and i_year2 set there.
@@ -70,8 +70,8 @@ Public Class ConfigOptions
                         If tbl.TableName = "Εκδηλώσεις" Then
                             'set it to friday or saturday the 
                             'weekend before the events day
-                            If Weekday(CDate(tDate1), FirstDayOfWeek.Sunday) = 1 Then tDate1 = Format(DateAdd("d", -2, tDate1), "dd/MM/yyyy")
-                            If Weekday(CDate(tDate1), FirstDayOfWeek.Sunday) = 7 Then tDate1 = Format(DateAdd("d", -1, tDate1), "dd/MM/yyyy")
+                            If Weekday(CDate(tDate1), FirstDayOfWeek.Sunday) = vbSunday Then tDate1 = Format(DateAdd("d", -2, tDate1), "dd/MM/yyyy")
+                            If Weekday(CDate(tDate1), FirstDayOfWeek.Sunday) = vbSaturday Then tDate1 = Format(DateAdd("d", -1, tDate1), "dd/MM/yyyy")
                         End If
                         'concatenate the dates
                         tDates += tDate1 & ","
@@ -162,14 +162,14 @@ Public Class ConfigOptions
         Dim iTemp, iMineEc As Short
         Dim dEcDate, dPascha As Date
 
-        iTemp = CShort(Year - 2)
-        iTemp = CShort(iTemp Mod 19)
-        iTemp = CShort(iTemp * 11)
-        iMineEc = CShort(iTemp Mod 30)
+        iTemp = Year - 2
+        iTemp = iTemp Mod 19
+        iTemp = iTemp * 11
+        iMineEc = iTemp Mod 30
 
         ' A moon value from 24 to 29 gives April 15 to 20. Otherwise the day counts from March
         ' 21 upward, and DateAdd rolls days past 31 over into April.
-        iTemp = CShort(44 - iMineEc)
+        iTemp = 44 - iMineEc
         'calculate the full moon day
         If iMineEc > 23 Then
             dEcDate = DateSerial(Year, 4, iTemp)

@@ -89,14 +89,13 @@ Public Class frmLessonsManager
         ' Dataset(data-set).
 
         Dim LesTable As New DataTable
-        Dim m_node As TreeNode
 
         ' The root node carries the data set name, and each lesson is a child at level 1. The
         ' "Level > 0" checks in this form therefore mean a lesson is selected.
         Dim nRoot As TreeNode = TreeView.Nodes.Add(m_LesSet.DataSetName)
 
         For Each LesTable In m_LesSet.Tables
-            m_node = nRoot.Nodes.Add(LesTable.TableName)
+            nRoot.Nodes.Add(LesTable.TableName)
         Next
         LesTable.Dispose()
 

@@ -36,8 +36,8 @@ Partial Public Class frmMain
             ' Both pickers get the same value so the range is no longer reversed. CDate parses
             ' this string with the current culture, so day and month order follows the system
             ' settings.
-            txtDayFirst.Value = CDate("11/09/" & CStr(ConfigGen.Year1))
-            txtDayLast.Value = CDate("11/09/" & CStr(ConfigGen.Year1))
+            txtDayFirst.Value = CDate("11/09/" & ConfigGen.Year1)
+            txtDayLast.Value = CDate("11/09/" & ConfigGen.Year1)
             Return False
         End If
         '

@@ -210,10 +210,10 @@ Public Class frmOptions
                 errorMsg += "Πληκτρολογήστε με τη μορφή ΥΥΥΥ-ΥΥ (πχ 2007-08)"
                 ErrorProvider1.SetError(txtSchYear, errorMsg)
             Else
-                firstYear = CShort(CInt(Me.txtSchYear.Text.Substring(0, 4)))
+                firstYear = CShort(Me.txtSchYear.Text.Substring(0, 4))
                 ' The two-digit part is prefixed with 20. For example, 2007-08 gives 2007 and
                 ' 2008, and the check below requires the second year to equal the first plus one.
-                secondYear = CShort(CInt("20" & Me.txtSchYear.Text.Substring(5, 2)))
+                secondYear = CShort("20" & Me.txtSchYear.Text.Substring(5, 2))
 
                 If (firstYear >= secondYear) Or (secondYear <> firstYear + 1) Then
                     e.Cancel = True
@@ -246,8 +246,8 @@ Public Class frmOptions
                 errorMsg += "Πληκτρολογήστε με τη μορφή ΗΗ/ΜΜ (πχ 03/06 )"
                 ErrorProvider1.SetError(sender, errorMsg)
             Else
-                firstDay = CShort(CInt(sender.Text.Substring(0, 2)))
-                firstMonth = CShort(CInt(sender.Text.Substring(3, 2)))
+                firstDay = CShort(sender.Text.Substring(0, 2))
+                firstMonth = CShort(sender.Text.Substring(3, 2))
 
                 ' The year 2008 is appended only so IsDate can check the day and month. Being a
                 ' leap year, it allows 29/02.

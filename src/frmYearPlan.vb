@@ -65,7 +65,7 @@ Public Class frmYearPlan
             ' Row i shows weekday i Mod 7, Monday first, matching the vbMonday offset used in
             ' FillGrid. For example, row 9 gives rc = 3, Τετ.
             rc = i Mod 7 + 1
-            dgView.Rows(i).Cells(0).Value = CStr(Choose(rc, "Δευ", "Τρί", "Τετ", "Πέμ", "Παρ", "Σάβ", "Κυρ"))
+            dgView.Rows(i).Cells(0).Value = Choose(rc, "Δευ", "Τρί", "Τετ", "Πέμ", "Παρ", "Σάβ", "Κυρ")
             If rc = 6 Or rc = 7 Then dgView.Rows(i).Cells(0).Style.BackColor = Color.Gray
         Next
 
