@@ -46,7 +46,7 @@ Public Class frmLessonsManager
         End If
     End Sub
 
-    Private Sub frmLessonsExpl_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub frmLessonsManager_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
 
         ' Load and initialize form's 
         ' layout, configurations etc.
@@ -165,7 +165,7 @@ Public Class frmLessonsManager
         ListView.Columns.Add("Ώρες")
     End Sub
 
-    Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuFileClose.Click
+    Private Sub mnuFileClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuFileClose.Click
         ' close the form
         Me.Close()
     End Sub
@@ -203,7 +203,7 @@ Public Class frmLessonsManager
     End Sub
 
 
-    Private Sub FoldersToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuViewFolders.Click
+    Private Sub mnuViewFolders_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuViewFolders.Click
         ToggleFoldersVisible()
     End Sub
 
@@ -218,8 +218,8 @@ Public Class frmLessonsManager
         ' then load control with file content using RichTextBox method.
         ' Finally set control visibility and show an appropriate form.
 
-        Dim frmMySaveFileDialog As New OpenFileDialog
-        With frmMySaveFileDialog
+        Dim frmMyOpenFileDialog As New OpenFileDialog
+        With frmMyOpenFileDialog
             .Title = "Εισαγωγή μαθήματος"
             .InitialDirectory = Application.StartupPath & "\Lessons"
             .Filter = "Μάθημα (*.les)|*.les|Κείμενο (*.txt)|*.txt| Όλα τα αρχεία (*.*)|*.*"
@@ -227,7 +227,7 @@ Public Class frmLessonsManager
         End With
 
         Dim strReturnValue As String
-        strReturnValue = frmMySaveFileDialog.FileName
+        strReturnValue = frmMyOpenFileDialog.FileName
 
         ' A nonzero length means a file name was picked.
         If strReturnValue.Length Then
